@@ -118,7 +118,7 @@ Public Class StandInCommand
             Return Inner.CommandText
         End Get
         Set(value As String)
-            value = value.Replace("SELECT CONVERT(Int,SCOPE_IDENTITY()) AS [value]", "SELECT CAST(lastval() AS int) AS [value]")
+            value = value.Replace("SELECT CONVERT(Int,SCOPE_IDENTITY()) AS [value]", ";SELECT CAST(lastval() AS int) AS [value]")
             Inner.CommandText = Regex.Replace(value, "\[([^\]]*)\]", """$1""")
         End Set
     End Property

@@ -9,7 +9,56 @@ Public Class Form1
         ' Binding the table itself lets navigator adds and deletes register with dc, so
         ' SubmitChanges saves them.
         OrderBindingSource.DataSource = dc.GetTable(Of L2S_NorthwindBaseVB.Order)()
+        ' Mono drops the DataMember that InitializeComponent set before the parent had a data source.
+        Order_DetailsBindingSource.DataMember = "Order_Details"
+        ' Mono leaves the detail grid's columns blank until its DataSource is set again.
+        Order_DetailsDataGridView.DataSource = Nothing
+        Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
+        ' Mono keeps the old line position when another order's fewer lines come in, and the grid then throws "list position".
+        Dim lines As CurrencyManager = Order_DetailsBindingSource.CurrencyManager
+        AddHandler lines.MetaDataChanged, Sub() If lines.Position >= lines.Count Then lines.Refresh()
+        ' Mono's nested paths ("Employee.FirstName") never follow the parent: each panel binds through a source of its own.
+        BindPanel(GroupBox1, "Employee")
+        BindPanel(GroupBox2, "Shipper")
 
+    End Sub
+
+    Private Sub BindPanel(ByVal panel As GroupBox, ByVal member As String)
+        Dim source As New BindingSource
+        source.DataSource = OrderBindingSource
+        source.DataMember = member
+        For Each box As Control In panel.Controls
+            If box.DataBindings.Count > 0 Then
+                Dim field As String = box.DataBindings(0).BindingMemberInfo.BindingField
+                box.DataBindings.Clear()
+                box.DataBindings.Add("Text", source, field, True)
+            End If
+        Next
+        ' Mono leaves the previous order's values in the boxes when this order has none.
+        AddHandler source.ListChanged, Sub()
+                                           If source.Count = 0 Then
+                                               For Each box As Control In panel.Controls
+                                                   If box.DataBindings.Count > 0 Then box.Text = ""
+                                               Next
+                                           End If
+                                       End Sub
+    End Sub
+
+    ' Mono's BindingSource never passes EndNew on to the table, which registers a new order only there: add it at once.
+    Private Sub OrderBindingSource_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles OrderBindingSource.AddingNew
+        e.NewObject = New L2S_NorthwindBaseVB.Order
+    End Sub
+
+    ' Mono leaves the position on the old order after Add new.
+    Private Sub OrderBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles OrderBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then OrderBindingSource.Position = e.NewIndex
+    End Sub
+
+    ' Mono moves the position without telling the grid when the last order is deleted, and the grid's new row then adds an empty order.
+    Private Sub OrderBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderBindingSource.CurrentChanged
+        If OrderDataGridView.CurrentCell IsNot Nothing AndAlso OrderDataGridView.CurrentCell.RowIndex <> OrderBindingSource.Position Then
+            OrderDataGridView.CurrentCell = OrderDataGridView(OrderDataGridView.CurrentCell.ColumnIndex, OrderBindingSource.Position)
+        End If
     End Sub
 
     Private Sub OrderBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderBindingNavigatorSaveItem.Click
