@@ -41,8 +41,8 @@ INSERT INTO dbo."Customers" ("CustomerID", "CompanyName", "ContactName", "City",
   ('ALFKI', 'Alfreds Futterkiste', 'Maria Anders', 'Berlin', 'Germany'),
   ('BONAP', 'Bon app''', 'Laurence Lebihan', 'Marseille', 'France'),
   ('HANAR', 'Hanari Carnes', 'Mario Pontes', 'Rio de Janeiro', 'Brazil');
-INSERT INTO dbo."CustomerDemographics" VALUES ('RETAIL', 'Retail shops'), ('WHOLESALE', 'Wholesale buyers');
-INSERT INTO dbo."CustomerCustomerDemo" VALUES ('ALFKI', 'RETAIL'), ('BONAP', 'RETAIL'), ('HANAR', 'WHOLESALE');
+INSERT INTO dbo."CustomerDemographics" VALUES ('RETAILSHOP', 'Retail shops'), ('WHOLESALER', 'Wholesale buyers');
+INSERT INTO dbo."CustomerCustomerDemo" VALUES ('ALFKI', 'RETAILSHOP'), ('BONAP', 'RETAILSHOP'), ('HANAR', 'WHOLESALER');
 INSERT INTO dbo."Employees" ("LastName", "FirstName", "Title", "Address", "City", "Region", "PostalCode", "Country", "ReportsTo") VALUES
   ('Fuller', 'Andrew', 'Vice President, Sales', '908 W. Capital Way', 'Tacoma', 'WA', '98401', 'USA', NULL),
   ('Davolio', 'Nancy', 'Sales Representative', '507 - 20th Ave. E.', 'Seattle', 'WA', '98122', 'USA', 1),

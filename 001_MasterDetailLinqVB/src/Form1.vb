@@ -61,6 +61,12 @@ Public Class Form1
         End If
     End Sub
 
+    ' Mono's navigator ignores what is typed into its position box.
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        Dim position As Integer
+        If e.KeyCode = Keys.Enter AndAlso Integer.TryParse(BindingNavigatorPositionItem.Text, position) Then OrderBindingSource.Position = position - 1
+    End Sub
+
     Private Sub OrderBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderBindingNavigatorSaveItem.Click
         Try
             ValidateChildren()
