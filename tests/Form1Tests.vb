@@ -39,12 +39,16 @@ Public Class Form1Tests
         Application.DoEvents()
     End Sub
 
+    Private Function Cell(grid As DataGridView, row As Integer, header As String) As DataGridViewCell
+        Return grid.Rows(row).Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.HeaderText = header)
+    End Function
+
     Private Function Column(grid As DataGridView, row As Integer, header As String) As Object
-        Return grid.Rows(row).Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.HeaderText = header).Value
+        Return Cell(grid, row, header).Value
     End Function
 
     Private Sub Type(grid As DataGridView, row As Integer, header As String, text As String)
-        grid.CurrentCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.HeaderText = header)
+        grid.CurrentCell = Cell(grid, row, header)
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
         grid.EndEdit()
