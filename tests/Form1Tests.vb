@@ -49,6 +49,7 @@ Public Class Form1Tests
 
     Private Sub Type(grid As DataGridView, row As Integer, header As String, text As String)
         grid.CurrentCell = Cell(grid, row, header)
+        Application.DoEvents()
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
         grid.EndEdit()
@@ -169,6 +170,44 @@ Public Class Form1Tests
         Assert.Equal(SampleOrders & " 5:Vins et alcools:3", OrdersInDatabase())
         Assert.Equal(32.38D, CDec(Database.Scalar("SELECT ""Freight"" FROM dbo.""Orders"" WHERE ""ShipCity"" = 'Reims'")))
         Assert.Equal(5, Column(Orders, 4, "Order ID"))
+        ' The grid's new row adds one order on the first keystroke.
+        Type(Orders, 5, "Ship Via", "2")
+        Type(Orders, 5, "Freight", "4.5")
+        Type(Orders, 5, "Ship Name", "Ernst Handel")
+        Orders.CurrentCell = Orders(0, 0)
+        Assert.Equal("of 6", Navigator("BindingNavigatorCountItem").Text)
+        Assert.StartsWith("Salvar:", Save())
+        Assert.Equal(SampleOrders & " 5:Vins et alcools:3 6:Ernst Handel:2", OrdersInDatabase())
+        Assert.Equal(4.5D, CDec(Database.Scalar("SELECT ""Freight"" FROM dbo.""Orders"" WHERE ""OrderID"" = 6")))
+    End Sub
+
+    <Fact>
+    Public Sub J11_ALineTypedIntoTheNewRowIsInserted()
+        Click("BindingNavigatorMoveLastItem")
+        Type(Lines, 0, "Product ID", "2")
+        Type(Lines, 0, "Unit Price", "19")
+        Type(Lines, 0, "Quantity", "5")
+        Type(Lines, 0, "Discount", "0")
+        Lines.CurrentCell = Lines(0, 1)
+        Assert.StartsWith("Salvar:", Save())
+        Assert.Equal("4:2:19.0000:5:0", Database.Scalar("SELECT string_agg(""OrderID"" || ':' || ""ProductID"" || ':' || ""UnitPrice"" || ':' || ""Quantity"" || ':' || ""Discount"", ' ') FROM dbo.""Order Details"" WHERE ""OrderID"" = 4"))
+        Assert.Equal({"2:5", "1"}, {ShownLines(), CStr(Lines.NewRowIndex)})
+    End Sub
+
+    <Fact>
+    Public Sub NewRowsEnteredAndLeftUntouchedAddNothing()
+        Orders.CurrentCell = Orders(6, 4)
+        Application.DoEvents()
+        Assert.Equal(4, Orders.CurrentRow.Index)
+        Orders.CurrentCell = Orders(0, 0)
+        Type(Lines, 1, "Quantity", "77")
+        Lines.CurrentCell = Lines(3, 2)
+        Application.DoEvents()
+        Lines.CurrentCell = Lines(0, 0)
+        Assert.Equal({"of 4", "1:12 2:77"}, {Navigator("BindingNavigatorCountItem").Text, ShownLines()})
+        Assert.StartsWith("Salvar:", Save())
+        Assert.Equal(SampleOrders, OrdersInDatabase())
+        Assert.Equal({77L, 7L}, {CLng(Database.Scalar("SELECT ""Quantity"" FROM dbo.""Order Details"" WHERE ""OrderID"" = 1 AND ""ProductID"" = 2")), CLng(Database.Scalar("SELECT count(*) FROM dbo.""Order Details"""))})
     End Sub
 
     <Fact>
@@ -178,6 +217,17 @@ Public Class Form1Tests
         Assert.Equal(2, Orders.CurrentRow.Index)
         Assert.StartsWith("Salvar:", Save())
         Assert.Equal("1:Alfreds Futterkiste:1 2:Bon app':2 3:Hanari Carnes:3", OrdersInDatabase())
+    End Sub
+
+    <Fact>
+    Public Sub J8_AfterDeletingTheFirstOrderEverythingShowsAndEditsTheNextOne()
+        Click("BindingNavigatorDeleteItem")
+        Assert.Equal({"2", "1", "2:15 3:6 1:20", "Steven", "United Package"}, {CStr(Column(Orders, Orders.CurrentRow.Index, "Order ID")), Navigator("BindingNavigatorPositionItem").Text, ShownLines(), Text("FirstNameTextBox"), Text("CompanyNameTextBox")})
+        Find(Of TextBox)("TitleTextBox").Text = "Chief"
+        ' The database refuses to delete an order that has lines (J9): remove them past the program.
+        Database.Scalar("DELETE FROM dbo.""Order Details"" WHERE ""OrderID"" = 1")
+        Assert.StartsWith("Salvar:", Save())
+        Assert.Equal("Buchanan:Chief Davolio:Sales Representative", Database.Scalar("SELECT string_agg(""LastName"" || ':' || ""Title"", ' ' ORDER BY ""EmployeeID"" DESC) FROM dbo.""Employees"" WHERE ""EmployeeID"" IN (2, 3)"))
     End Sub
 
     <Fact>

@@ -52,12 +52,40 @@ Public Class Form1
     ' Mono leaves the position on the old order after Add new.
     Private Sub OrderBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles OrderBindingSource.ListChanged
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then OrderBindingSource.Position = e.NewIndex
+        ' Mono's grid sets the position from the row after a deleted order before that row moves up: one order ahead.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso OrderDataGridView.CurrentCell IsNot Nothing Then OrderBindingSource.Position = OrderDataGridView.CurrentCell.RowIndex
     End Sub
 
-    ' Mono moves the position without telling the grid when the last order is deleted, and the grid's new row then adds an empty order.
+    ' Mono moves the position without telling the grid when the last order is deleted, and leaves the grid on its new row.
     Private Sub OrderBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderBindingSource.CurrentChanged
         If OrderDataGridView.CurrentCell IsNot Nothing AndAlso OrderDataGridView.CurrentCell.RowIndex <> OrderBindingSource.Position Then
             OrderDataGridView.CurrentCell = OrderDataGridView(OrderDataGridView.CurrentCell.ColumnIndex, OrderBindingSource.Position)
+        End If
+    End Sub
+
+    ' Mono's grid adds an item each time its new row is entered, twice on a click, and moves to the last row when the position
+    ' follows it: entering the new row adds nothing and stays there...
+    Private Sub Grids_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles OrderDataGridView.RowEnter, Order_DetailsDataGridView.RowEnter
+        Dim grid As DataGridView = DirectCast(sender, DataGridView)
+        Dim source As BindingSource = DirectCast(grid.DataSource, BindingSource)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.RowIndex = grid.NewRowIndex Then
+            source.RaiseListChangedEvents = False
+            source.AllowNew = False
+            source.RaiseListChangedEvents = True
+            BeginInvoke(New MethodInvoker(AddressOf source.ResetAllowNew))
+            grid.CurrentCell = grid(e.ColumnIndex, e.RowIndex)
+        End If
+    End Sub
+
+    ' ...and the first keystroke in the new row, past the end of the list, adds the item and edits it instead.
+    Private Sub Grids_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles OrderDataGridView.CellBeginEdit, Order_DetailsDataGridView.CellBeginEdit
+        Dim grid As DataGridView = DirectCast(sender, DataGridView)
+        Dim source As BindingSource = DirectCast(grid.DataSource, BindingSource)
+        If e.RowIndex = source.Count Then
+            e.Cancel = True
+            source.AddNew()
+            grid.CurrentCell = grid(e.ColumnIndex, e.RowIndex)
+            grid.BeginEdit(True)
         End If
     End Sub
 
