@@ -365,7 +365,7 @@ Public Class Employee
 				Else
 					Me._ReportsTo = CType(Nothing,Integer?)
 				End If
-				Me.SendPropertyChanged("Employee")
+				Me.SendPropertyChanged("manager")
 			End If
 		End Set
 	End Property
