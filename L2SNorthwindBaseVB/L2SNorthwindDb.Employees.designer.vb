@@ -363,7 +363,7 @@ Public Class Employee
 					value.Employees.Add(Me)
 					Me._ReportsTo = value.EmployeeID
 				Else
-					Me._ReportsTo = CType(Nothing,Integer?)
+					Me._ReportsTo = Nothing
 				End If
 				Me.SendPropertyChanged("manager")
 			End If
@@ -491,7 +491,7 @@ Public Class EmployeeTerritory
 					value.EmployeeTerritories.Add(Me)
 					Me._EmployeeID = value.EmployeeID
 				Else
-					Me._EmployeeID = CType(0,Integer)
+					Me._EmployeeID = 0
 				End If
 				Me.SendPropertyChanged("Employee")
 			End If
@@ -517,7 +517,7 @@ Public Class EmployeeTerritory
 					value.EmployeeTerritories.Add(Me)
 					Me._TerritoryID = value.TerritoryID
 				Else
-					Me._TerritoryID = CType(Nothing,String)
+					Me._TerritoryID = Nothing
 				End If
 				Me.SendPropertyChanged("Territory")
 			End If
