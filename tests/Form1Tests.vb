@@ -90,14 +90,14 @@ Public Class Form1Tests
     Private Const SampleOrders As String = "1:Alfreds Futterkiste:1 2:Bon app':2 3:Hanari Carnes:3 4:Alfreds Futterkiste:2"
 
     <Fact>
-    Public Sub J1_TheGridListsEveryOrder()
+    Public Sub TheGridListsEveryOrder()
         Assert.Equal({1, 2, 3, 4}, Enumerable.Range(0, Orders.RowCount - 1).Select(Function(r) CInt(Column(Orders, r, "Order ID"))))
         Assert.Equal("Bon app'", Column(Orders, 1, "Ship Name"))
         Assert.Equal("of 4", Navigator("BindingNavigatorCountItem").Text)
     End Sub
 
     <Fact>
-    Public Sub J2_TheDetailGridShowsTheCurrentOrdersLines()
+    Public Sub TheDetailGridShowsTheCurrentOrdersLines()
         Assert.Equal("1:12 2:10", ShownLines())
         Click("BindingNavigatorMoveNextItem")
         Assert.Equal("2:15 3:6 1:20", ShownLines())
@@ -105,7 +105,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J2_OrdersWithFewerOrNoLinesComeInWithoutError()
+    Public Sub OrdersWithFewerOrNoLinesComeInWithoutError()
         Click("BindingNavigatorMoveNextItem")
         Lines.CurrentCell = Lines(1, 2)
         Click("BindingNavigatorMovePreviousItem")
@@ -117,7 +117,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J3_TheEmployeePanelFollowsTheSelection()
+    Public Sub TheEmployeePanelFollowsTheSelection()
         Assert.Equal({"Nancy", "Davolio", "Sales Representative", "507 - 20th Ave. E.", "Seattle", "USA", "WA", "98122"},
                      {Text("FirstNameTextBox"), Text("LastNameTextBox"), Text("TitleTextBox"), Text("AddressTextBox"), Text("CityTextBox"), Text("CountryTextBox"), Text("RegionTextBox"), Text("PostalCodeTextBox")})
         Orders.CurrentCell = Orders(0, 1)
@@ -125,14 +125,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J4_TheShipperPanelFollowsTheSelection()
+    Public Sub TheShipperPanelFollowsTheSelection()
         Assert.Equal({"Speedy Express", "(503) 555-9831", "1"}, {Text("CompanyNameTextBox"), Text("PhoneTextBox"), Text("ShipperIDTextBox")})
         Orders.CurrentCell = Orders(0, 2)
         Assert.Equal({"Federal Shipping", "(503) 555-9931", "3"}, {Text("CompanyNameTextBox"), Text("PhoneTextBox"), Text("ShipperIDTextBox")})
     End Sub
 
     <Fact>
-    Public Sub J5_TheNavigatorMovesTheCurrentOrder()
+    Public Sub TheNavigatorMovesTheCurrentOrder()
         Dim moves As New List(Of String)
         For Each button In {"BindingNavigatorMoveLastItem", "BindingNavigatorMovePreviousItem", "BindingNavigatorMoveFirstItem", "BindingNavigatorMoveNextItem"}
             Click(button)
@@ -146,7 +146,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J6_SaveStoresEditsToOrdersLinesEmployeesAndShippers()
+    Public Sub SaveStoresEditsToOrdersLinesEmployeesAndShippers()
         Type(Orders, 0, "Ship Name", "Edited")
         Type(Lines, 1, "Quantity", "99")
         Find(Of TextBox)("FirstNameTextBox").Text = "Nanette"
@@ -159,7 +159,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J7_AddNewInsertsTheTypedOrder()
+    Public Sub AddNewInsertsTheTypedOrder()
         Click("BindingNavigatorAddNewItem")
         Assert.Equal({4, "", "", ""}, {Orders.CurrentRow.Index, Text("FirstNameTextBox"), Text("CompanyNameTextBox"), Text("PhoneTextBox")})
         Type(Orders, 4, "Ship Name", "Vins et alcools")
@@ -182,7 +182,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J11_ALineTypedIntoTheNewRowIsInserted()
+    Public Sub ALineTypedIntoTheNewRowIsInserted()
         Click("BindingNavigatorMoveLastItem")
         Type(Lines, 0, "Product ID", "2")
         Type(Lines, 0, "Unit Price", "19")
@@ -211,7 +211,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J8_DeleteRemovesTheOrder()
+    Public Sub DeleteRemovesTheOrder()
         Click("BindingNavigatorMoveLastItem")
         Click("BindingNavigatorDeleteItem")
         Assert.Equal(2, Orders.CurrentRow.Index)
@@ -220,18 +220,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J8_AfterDeletingTheFirstOrderEverythingShowsAndEditsTheNextOne()
+    Public Sub AfterDeletingTheFirstOrderEverythingShowsAndEditsTheNextOne()
         Click("BindingNavigatorDeleteItem")
         Assert.Equal({"2", "1", "2:15 3:6 1:20", "Steven", "United Package"}, {CStr(Column(Orders, Orders.CurrentRow.Index, "Order ID")), Navigator("BindingNavigatorPositionItem").Text, ShownLines(), Text("FirstNameTextBox"), Text("CompanyNameTextBox")})
         Find(Of TextBox)("TitleTextBox").Text = "Chief"
-        ' The database refuses to delete an order that has lines (J9): remove them past the program.
+        ' The database refuses to delete an order that has lines: remove them past the program.
         Database.Scalar("DELETE FROM dbo.""Order Details"" WHERE ""OrderID"" = 1")
         Assert.StartsWith("Salvar:", Save())
         Assert.Equal("Buchanan:Chief Davolio:Sales Representative", Database.Scalar("SELECT string_agg(""LastName"" || ':' || ""Title"", ' ' ORDER BY ""EmployeeID"" DESC) FROM dbo.""Employees"" WHERE ""EmployeeID"" IN (2, 3)"))
     End Sub
 
     <Fact>
-    Public Sub J8_AnAddedOrderDeletedAgainIsNotSaved()
+    Public Sub AnAddedOrderDeletedAgainIsNotSaved()
         Click("BindingNavigatorAddNewItem")
         Click("BindingNavigatorDeleteItem")
         Assert.StartsWith("Salvar:", Save())
@@ -239,7 +239,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J9_ARefusedSaveShowsTheDatabasesMessageAndStoresNothing()
+    Public Sub ARefusedSaveShowsTheDatabasesMessageAndStoresNothing()
         Click("BindingNavigatorAddNewItem")
         Type(Orders, 4, "Ship Via", "99")
         Type(Orders, 0, "Ship Name", "Not stored")
@@ -249,14 +249,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J9_DeletingAnOrderThatHasLinesIsRefused()
+    Public Sub DeletingAnOrderThatHasLinesIsRefused()
         Click("BindingNavigatorDeleteItem")
         Assert.StartsWith("Erro ao salvar dados: 23503: update or delete on table ""Orders"" violates foreign key constraint", Save())
         Assert.Equal(SampleOrders, OrdersInDatabase())
     End Sub
 
     <Fact>
-    Public Sub J10_SairEndsTheProgram()
+    Public Sub SairEndsTheProgram()
         Find(Of Button)("Button1").PerformClick()
         Application.DoEvents()
         Assert.True(form.IsDisposed)

@@ -1,7 +1,7 @@
 Public Class LibraryTests
 
     <Fact>
-    Public Sub L1_TheDataContextReadsEveryTableAndLoadsAssociationsBothWays()
+    Public Sub TheDataContextReadsEveryTableAndLoadsAssociationsBothWays()
         Database.Reset()
         Using dc As New L2SNorthwindDbDataContext
             Assert.Equal({3, 2, 3, 3, 2, 2, 4, 7, 3, 3}, {dc.GetTable(Of Customer).Count(), dc.GetTable(Of CustomerDemographic).Count(), dc.GetTable(Of CustomerCustomerDemo).Count(),
@@ -38,8 +38,8 @@ Public Class LibraryTests
     <InlineData(GetType(Employee), "manager", GetType(Employee), "Employees", "ReportsTo", "EmployeeID", 1, 2, Nothing)>
     <InlineData(GetType(CustomerCustomerDemo), "Customer", GetType(Customer), "CustomerCustomerDemos", "CustomerID", "CustomerID", "ALFKI", "BONAP", Nothing)>
     <InlineData(GetType(CustomerCustomerDemo), "CustomerDemographic", GetType(CustomerDemographic), "CustomerCustomerDemos", "CustomerTypeID", "CustomerTypeID", "RETAIL", "WHOLESALE", Nothing)>
-    Public Sub L2_AReferenceKeepsItsKeyAndBothEndsInStep(childType As Type, reference As String, parentType As Type, children As String,
-                                                        key As String, parentKey As String, firstKey As Object, secondKey As Object, cleared As Object)
+    Public Sub AReferenceKeepsItsKeyAndBothEndsInStep(childType As Type, reference As String, parentType As Type, children As String,
+                                                     key As String, parentKey As String, firstKey As Object, secondKey As Object, cleared As Object)
         Dim child = Activator.CreateInstance(childType)
         Dim first = Activator.CreateInstance(parentType)
         Dim second = Activator.CreateInstance(parentType)
